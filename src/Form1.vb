@@ -94,6 +94,7 @@ Public Class Form1
         Dim Arquivos() As FileInfo
         ' Lists every file in the folder, whatever its extension.
         Arquivos = DirInfo.GetFiles
+        Array.Sort(Arquivos, Function(a, b) String.CompareOrdinal(a.Name, b.Name))
 
         'Carrega o numero de arquivos para definir o ultimo numero de arquivo
         If Arquivos.Length = 0 Then
@@ -114,7 +115,7 @@ Public Class Form1
         End If
 
         'Carrega o nome do arquivo
-        NomeArquivo = diretorio & "\" & iNomeArquivo.ToString & ".mac"
+        NomeArquivo = Path.Combine(diretorio, iNomeArquivo.ToString & ".mac")
 
         ' No file is created here. The number is picked again from the folder when the order is
         ' saved, and this box is updated then.
@@ -214,6 +215,7 @@ Public Class Form1
         DirInfo = Directory.CreateDirectory(diretorio)
         Dim Arquivos() As FileInfo
         Arquivos = DirInfo.GetFiles
+        Array.Sort(Arquivos, Function(a, b) String.CompareOrdinal(a.Name, b.Name))
 
         If Me.IsNovaOrdemServico = True Then
 
@@ -229,7 +231,7 @@ Public Class Form1
             End If
 
             'Carrega o nome do arquivo
-            NomeArquivo = diretorio & "\" & iNomeArquivo.ToString & ".mac"
+            NomeArquivo = Path.Combine(diretorio, iNomeArquivo.ToString & ".mac")
             ' Shows the number the file was actually saved under.
             txtNumeroOS.Text = iNomeArquivo.ToString()
         Else
@@ -301,9 +303,9 @@ Public Class Form1
 
 
     ''' <summary>
-    ''' Recomputes every subtotal and the totals whenever any price, quantity or discount box loses
-    ''' focus. Text is converted implicitly. The first value that is not a number shows a message
-    ''' and stops the whole recalculation, leaving the previous totals on screen.
+    ''' Recomputes every subtotal and the totals whenever any price, quantity, discount or surcharge
+    ''' box loses focus. Text is converted implicitly. The first value that is not a number shows a
+    ''' message and stops the whole recalculation, leaving the previous totals on screen.
     ''' </summary>
     Private Sub ControlLeave(ByVal Sender As Object, ByVal e As System.EventArgs) Handles txtPreco1.Leave, _
                                                                                             txtPreco2.Leave, _
@@ -319,7 +321,8 @@ Public Class Form1
                                                                                             txtQtd5.Leave, _
                                                                                             txtQtd6.Leave, _
                                                                                             txtQtd7.Leave, _
-                                                                                            txtDesconto.Leave
+                                                                                            txtDesconto.Leave, _
+                                                                                            txtAcrescimo.Leave
 
         Dim dPrecoRoupa1, dPrecoRoupa2, dPrecoRoupa3, dPrecoRoupa4, dPrecoRoupa5, dPrecoRoupa6, dPrecoRoupa7 As Double
         Dim dSubTotalRoupa1 As Double = Nothing
@@ -492,6 +495,7 @@ Public Class Form1
                          dSubTotalRoupa7
 
         dDesconto = txtDesconto.Text
+        dAcrescimo = txtAcrescimo.Text
         dAcrescimo = (dSubTotalGeral * dAcrescimo) / 100
         ' The discount is an amount, not a percentage. Example: 3 shirts at 5,25 make 15,75, and
         ' one pair of trousers at 7,95 brings the total to 23,70. Minus the default discount of
@@ -525,7 +529,7 @@ Public Class Form1
             ' Cleared before the file is looked up, so even a failed open leaves the form unable
             ' to save until Nova Ordem is pressed.
             Me.IsNovaOrdemServico = False
-            NomeArquivo = "C:\Lavanderia\Lanvevio\OS\" & txtNumeroOS.Text & ".mac"
+            NomeArquivo = Path.Combine("C:\Lavanderia\Lanvevio\OS", txtNumeroOS.Text & ".mac")
 
             Dim fiArquivo As FileInfo = New FileInfo(NomeArquivo)
 
@@ -613,7 +617,7 @@ Public Class Form1
             Exit Sub
         End If
         prntDialog.Document = PrepararImpressao()
-        prntDialog.ShowDialog()
+        If prntDialog.ShowDialog() = DialogResult.OK Then prntDialog.Document.Print()
 
     End Sub
 
