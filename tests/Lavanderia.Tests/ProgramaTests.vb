@@ -42,7 +42,7 @@ Public Class ProgramaTests
 
         Janela.dtpHoraEntrega.Value = Date.Today.AddHours(10)
         Assert.Equal({"Informe o numero da ordem de serviço e/ou crie uma nova ordem de serviço."}, Clicar(Janela.btnSalvar))
-        Assert.False(Directory.Exists(PastaOrdens) AndAlso Directory.GetFiles(PastaOrdens).Length > 0)
+        Assert.Empty(Directory.GetFiles(PastaOrdens))
     End Sub
 
     <Fact>
