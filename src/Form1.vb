@@ -109,7 +109,7 @@ Public Class Form1
             Try
                 ' Example: a last file named 1004.mac gives 1005.
                 iNomeArquivo = CInt(iNome) + 1
-            Catch ex As FormatException
+            Catch ex As InvalidCastException
                 MsgBox("Erro ao criar uma nova ordem :  " + ex.Message)
             End Try
         End If
@@ -189,7 +189,7 @@ Public Class Form1
     ''' <summary>
     ''' Writes the order as a plain text file of 39 lines, one control value per line, in a fixed
     ''' order that btnAbrir_Click reads back by position. Only an order started with Nova Ordem can
-    ''' be saved.
+    ''' be saved. Its first save takes the next number; saving it again rewrites that file.
     ''' </summary>
     Private Sub SalvarOrdemServico()
         'Verifica se a OS esta em branco ou se não é uma nova ordem
@@ -217,7 +217,7 @@ Public Class Form1
         Arquivos = DirInfo.GetFiles
         Array.Sort(Arquivos, Function(a, b) String.CompareOrdinal(a.Name, b.Name))
 
-        If Me.IsNovaOrdemServico = True Then
+        If Me.IsNovaOrdemServico = True And Me.isOrdemServicoSalva = False Then
 
             'Carrega o numero de arquivos para definir o ultimo numero de arquivo
             If Arquivos.Length = 0 Then
@@ -227,7 +227,12 @@ Public Class Form1
                 LastFile = Arquivos(Arquivos.Length - 1)
                 Dim iNome As String
                 iNome = System.IO.Path.GetFileNameWithoutExtension(LastFile.FullName)
-                iNomeArquivo = CInt(iNome) + 1
+                Try
+                    iNomeArquivo = CInt(iNome) + 1
+                Catch ex As InvalidCastException
+                    MsgBox("Erro ao salvar a ordem de serviço :  " + ex.Message)
+                    Exit Sub
+                End Try
             End If
 
             'Carrega o nome do arquivo
@@ -235,7 +240,7 @@ Public Class Form1
             ' Shows the number the file was actually saved under.
             txtNumeroOS.Text = iNomeArquivo.ToString()
         Else
-            NomeArquivo = "C:\Lavanderia\Lanvevio\OS" & txtNumeroOS.Text & ".mac"
+            NomeArquivo = Path.Combine("C:\Lavanderia\Lanvevio\OS", txtNumeroOS.Text & ".mac")
         End If
 
         ' This constructor replaces any file already at the path rather than appending to it.
@@ -494,8 +499,13 @@ Public Class Form1
                          dSubTotalRoupa6 + _
                          dSubTotalRoupa7
 
-        dDesconto = txtDesconto.Text
-        dAcrescimo = txtAcrescimo.Text
+        Try
+            dDesconto = txtDesconto.Text
+            dAcrescimo = txtAcrescimo.Text
+        Catch ex As InvalidCastException
+            MsgBox("O valor informado não é válido " & vbCrLf & "Tente novamente")
+            Exit Sub
+        End Try
         dAcrescimo = (dSubTotalGeral * dAcrescimo) / 100
         ' The discount is an amount, not a percentage. Example: 3 shirts at 5,25 make 15,75, and
         ' one pair of trousers at 7,95 brings the total to 23,70. Minus the default discount of

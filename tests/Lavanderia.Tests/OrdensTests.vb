@@ -56,10 +56,15 @@ Public Class OrdensTests
     End Sub
 
     <Fact>
-    Public Sub SalvarGravaAs39LinhasENumeraAOrdemSeguinte()
+    Public Sub SalvarGravaAs39LinhasRegravaAMesmaOrdemENumeraASeguinte()
         Assert.Equal({"Ordem de serviço 1000 SALVA com sucesso. "}, SalvarOrdem("Maria", Date.Today.AddHours(10)))
         Dim primeira As String = Path.Combine(PastaOrdens, "1000.mac")
         Assert.Equal(Campos(), File.ReadAllLines(primeira))
+
+        Janela.txtNomeCliente.Text = "Maria Souza"
+        Assert.Equal({"Ordem de serviço 1000 SALVA com sucesso. "}, Clicar(Janela.btnSalvar, DialogResult.OK))
+        Assert.Equal(Campos(), File.ReadAllLines(primeira))
+        Assert.Single(Directory.GetFiles(PastaOrdens))
         Dim conteudo As String = File.ReadAllText(primeira)
 
         SalvarOrdem("João", Date.Today.AddHours(11))
@@ -74,6 +79,16 @@ Public Class OrdensTests
         Assert.Equal({"Informe o numero da ordem de serviço e/ou crie uma nova ordem de serviço."}, Clicar(Janela.btnSalvar))
         Assert.Equal({"Informe a hora da entrega das roupas..."}, SalvarOrdem("Maria", Date.Today))
         Assert.Empty(Directory.GetFiles(PastaOrdens))
+    End Sub
+
+    <Fact>
+    Public Sub UmArquivoQueNaoEOrdemNaPastaAvisaENadaGrava()
+        Directory.CreateDirectory(PastaOrdens)
+        File.WriteAllText(Path.Combine(PastaOrdens, "leiame.txt"), "")
+        Assert.StartsWith("Erro ao criar uma nova ordem", Clicar(Janela.btnNovaOrdem, DialogResult.Yes, DialogResult.OK)(1))
+        Janela.dtpHoraEntrega.Value = Date.Today.AddHours(10)
+        Assert.StartsWith("Erro ao salvar a ordem de serviço", Assert.Single(Clicar(Janela.btnSalvar, DialogResult.OK)))
+        Assert.Equal({"leiame.txt"}, Directory.GetFiles(PastaOrdens).Select(AddressOf Path.GetFileName))
     End Sub
 
     <Fact>

@@ -35,9 +35,13 @@ Public Class TotaisTests
     <Fact>
     Public Sub UmValorQueNaoENumeroAvisaEMantemOsTotais()
         Digitar(Janela.txtQtd1, "3")
-        Assert.Equal({"O valor informado não é válido " & vbCrLf & "Tente novamente"}, Digitar(Janela.txtQtd2, "abc"))
-        Assert.Equal({"15,75", "0,00", "15,75", "14,75"},
-                     {Janela.txtSubTotal1.Text, Janela.txtSubTotal2.Text, Janela.txtValorTotal.Text, Janela.txtValorPagar.Text})
+        For Each caixa As TextBox In {Janela.txtQtd2, Janela.txtDesconto, Janela.txtAcrescimo}
+            Dim anterior As String = caixa.Text
+            Assert.Equal({"O valor informado não é válido " & vbCrLf & "Tente novamente"}, Digitar(caixa, ""))
+            Assert.Equal({"15,75", "0,00", "15,75", "14,75"},
+                         {Janela.txtSubTotal1.Text, Janela.txtSubTotal2.Text, Janela.txtValorTotal.Text, Janela.txtValorPagar.Text})
+            caixa.Text = anterior
+        Next
     End Sub
 
     <Theory>
