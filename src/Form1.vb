@@ -788,7 +788,6 @@ Public Class Form1
                         Pen(Color.Black, 2), 60, 188, 720, 188)
 
         Fonte = New Font("Times New Roman", 12, FontStyle.Bold)
-        Fonte = New Font("Times New Roman", 12, FontStyle.Bold)
 
         e.Graphics.DrawString("Cliente:  ", Fonte, _
         Brushes.Black, 100, 220)
