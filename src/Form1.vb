@@ -240,7 +240,7 @@ Public Class Form1
             ' Shows the number the file was actually saved under.
             txtNumeroOS.Text = iNomeArquivo.ToString()
         Else
-            NomeArquivo = Path.Combine("C:\Lavanderia\Lanvevio\OS", txtNumeroOS.Text & ".mac")
+            NomeArquivo = Path.Combine(diretorio, txtNumeroOS.Text & ".mac")
         End If
 
         ' This constructor replaces any file already at the path rather than appending to it.
