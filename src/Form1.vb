@@ -104,11 +104,11 @@ Public Class Form1
         Else
             Dim LastFile As FileInfo
             LastFile = Arquivos(Arquivos.Length - 1)
-            Dim iNome As String
-            iNome = System.IO.Path.GetFileNameWithoutExtension(LastFile.FullName)
+            Dim strNome As String
+            strNome = System.IO.Path.GetFileNameWithoutExtension(LastFile.FullName)
             Try
                 ' Example: a last file named 1004.mac gives 1005.
-                iNomeArquivo = CInt(iNome) + 1
+                iNomeArquivo = CInt(strNome) + 1
             Catch ex As InvalidCastException
                 MsgBox("Erro ao criar uma nova ordem :  " + ex.Message)
             End Try
@@ -225,10 +225,10 @@ Public Class Form1
             Else
                 Dim LastFile As FileInfo
                 LastFile = Arquivos(Arquivos.Length - 1)
-                Dim iNome As String
-                iNome = System.IO.Path.GetFileNameWithoutExtension(LastFile.FullName)
+                Dim strNome As String
+                strNome = System.IO.Path.GetFileNameWithoutExtension(LastFile.FullName)
                 Try
-                    iNomeArquivo = CInt(iNome) + 1
+                    iNomeArquivo = CInt(strNome) + 1
                 Catch ex As InvalidCastException
                     MsgBox("Erro ao salvar a ordem de serviço :  " + ex.Message)
                     Exit Sub
