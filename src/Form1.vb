@@ -611,13 +611,13 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Builds a fresh PrintDocument wired to ImprimirDocumento_PrintPage_1 on each call. The page
+    ''' Builds a fresh PrintDocument wired to ImprimirDocumento_PrintPage on each call. The page
     ''' is drawn from the controls as they are at print time, not from the saved file.
     ''' </summary>
     Private Function PrepararImpressao() As PrintDocument
         Dim Impresso As PrintDocument
         Impresso = New PrintDocument
-        AddHandler Impresso.PrintPage, AddressOf ImprimirDocumento_PrintPage_1
+        AddHandler Impresso.PrintPage, AddressOf ImprimirDocumento_PrintPage
         Return Impresso
     End Function
 
@@ -756,7 +756,7 @@ Public Class Form1
     ''' Draws a single page. Coordinates are in the printer's default unit of hundredths of an inch,
     ''' so the rules from 60 to 720 span 6.6 inches.
     ''' </summary>
-    Private Sub ImprimirDocumento_PrintPage_1(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles ImprimirDocumento.PrintPage
+    Private Sub ImprimirDocumento_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles ImprimirDocumento.PrintPage
 
         'Tabela - Desenha  a linha acima 
         e.Graphics.DrawLine(New _
