@@ -36,16 +36,14 @@ Public Class Form1
         Dim dtpDataTempEntrega As DateTime
         dtpDataTempEntrega = dtpHoraEntrega.Value
 
-        Dim HoraDefault As DateTime
-        HoraDefault = dtpHoraEntrega.Value
         Dim HoraMinimaDefault As DateTime
         ' Exactly 9:00 still counts as same-day service because the comparison is
         ' less-than-or-equal. The Saturday rule is only checked after 9:00, so a Saturday drop-off
         ' at 08:00 is promised for Saturday at 17:00.
-        HoraMinimaDefault = New DateTime(HoraDefault.Year, HoraDefault.Month, HoraDefault.Day, 9, 0, 0)
+        HoraMinimaDefault = New DateTime(dtpDataTempEntrega.Year, dtpDataTempEntrega.Month, dtpDataTempEntrega.Day, 9, 0, 0)
         'Verifica se a hora é menor ou igual a 9:00
         'Caso seja mantem a mesma data para hora
-        If HoraDefault <= HoraMinimaDefault Then
+        If dtpDataTempEntrega <= HoraMinimaDefault Then
             dtpDataEsperada.Value = dtpDataTempEntrega
             dtpHoraEsperada.Value = New DateTime(dtpDataTempEntrega.Year, dtpDataTempEntrega.Month, dtpDataTempEntrega.Day, 17, 0, 0)
         Else
