@@ -33,32 +33,32 @@ Public Class Form1
     ''' </summary>
     Private Sub dtpHoraEntrega_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpHoraEntrega.ValueChanged
 
-        Dim dtpDataTempEntrega As DateTime
-        dtpDataTempEntrega = dtpHoraEntrega.Value
+        Dim DataHoraEntrega As DateTime
+        DataHoraEntrega = dtpHoraEntrega.Value
 
         Dim HoraMinimaDefault As DateTime
         ' Exactly 9:00 still counts as same-day service because the comparison is
         ' less-than-or-equal. The Saturday rule is only checked after 9:00, so a Saturday drop-off
         ' at 08:00 is promised for Saturday at 17:00.
-        HoraMinimaDefault = New DateTime(dtpDataTempEntrega.Year, dtpDataTempEntrega.Month, dtpDataTempEntrega.Day, 9, 0, 0)
+        HoraMinimaDefault = New DateTime(DataHoraEntrega.Year, DataHoraEntrega.Month, DataHoraEntrega.Day, 9, 0, 0)
         'Verifica se a hora é menor ou igual a 9:00
         'Caso seja mantem a mesma data para hora
-        If dtpDataTempEntrega <= HoraMinimaDefault Then
-            dtpDataEsperada.Value = dtpDataTempEntrega
-            dtpHoraEsperada.Value = New DateTime(dtpDataTempEntrega.Year, dtpDataTempEntrega.Month, dtpDataTempEntrega.Day, 17, 0, 0)
+        If DataHoraEntrega <= HoraMinimaDefault Then
+            dtpDataEsperada.Value = DataHoraEntrega
+            dtpHoraEsperada.Value = New DateTime(DataHoraEntrega.Year, DataHoraEntrega.Month, DataHoraEntrega.Day, 17, 0, 0)
         Else
             'Verifica se é sabado para garantir que não prometa entrega
             'para segunda-feira no dia seguinte esperado
-            If dtpDataTempEntrega.DayOfWeek = DayOfWeek.Saturday Then
+            If DataHoraEntrega.DayOfWeek = DayOfWeek.Saturday Then
                 'Se for sabado marca entrega para segunda-feira as 8:00
-                dtpDataEsperada.Value = dtpDataTempEntrega.AddDays(2)
+                dtpDataEsperada.Value = DataHoraEntrega.AddDays(2)
                 ' Two days after Saturday is Monday. Taking Date first drops the drop-off time, so
                 ' the result is exactly 08:00.
-                dtpHoraEsperada.Value = dtpDataTempEntrega.Date.AddDays(2).AddHours(8)
+                dtpHoraEsperada.Value = DataHoraEntrega.Date.AddDays(2).AddHours(8)
             Else
                 ' Qualquer outro dia ou acima de 9:00 marca para o  dia seguinte as 8:00
-                dtpDataEsperada.Value = dtpDataTempEntrega.Date.AddDays(1)
-                dtpHoraEsperada.Value = dtpDataTempEntrega.Date.AddDays(1).AddHours(8)
+                dtpDataEsperada.Value = DataHoraEntrega.Date.AddDays(1)
+                dtpHoraEsperada.Value = DataHoraEntrega.Date.AddDays(1).AddHours(8)
             End If
         End If
     End Sub
